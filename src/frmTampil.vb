@@ -150,7 +150,6 @@ Public Class frmTampil
     ''' </summary>
     Sub Awal()
         btnNext.Enabled = True
-        txtUang.Text = Format(uang, "standard")
         txtTanggal.Text = Format(tanggal, "Medium Date")
         txtHari.Text = 0
         txtG1P.Text = 0
@@ -190,6 +189,7 @@ Public Class frmTampil
 
         '----isi nilai var kas dan tanggal------------
         uang = 2000000
+        txtUang.Text = Format(uang, "standard")
         tanggal = #7/1/2011#
         nilaiG1 = 0
         nilaiG2 = 0

@@ -4,6 +4,7 @@
 Public Class JobTests
 
     Private Shared Sub AssertStartState(ByVal form As frmTampil)
+        Assert.Equal("2,000,000.00", form.txtUang.Text)
         Assert.Equal("0", form.txtHari.Text)
         Assert.Equal(#7/1/2011#, Date.Parse(form.txtTanggal.Text))
         Assert.False(form.grpKeputusan.Visible)
@@ -18,7 +19,6 @@ Public Class JobTests
     Public Sub StartShowsNewGameAndWholeSchedule()
         Using form = NewGame()
             Assert.Equal("Velvivio 2011", form.Text)
-            Assert.Equal("2,000,000.00", form.txtUang.Text)
             AssertStartState(form)
             Dim lines = form.txtPermintaan.Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal("Tanggal" & vbTab & "P1" & vbTab & "P2" & vbTab & "P3", lines(0))
@@ -116,6 +116,9 @@ Public Class JobTests
             PlayDay1(form)
             form.btnReset.PerformClick()
             AssertStartState(form)
+
+            Opening(form, "10", "0", "0", "20", "30")
+            Assert.Equal("1,940,000.00", form.txtUang.Text)
         End Using
     End Sub
 
