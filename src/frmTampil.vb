@@ -985,18 +985,18 @@ Public Class frmTampil
     ''' <summary>
     ''' Returns either qty or 0, so a day's demand for one product is filled completely or lost
     ''' completely, never split. Columns 0 to 4 of the bill of materials are checked against
-    ''' processed stock in G2, column 5 against A in G3.
+    ''' processed stock in G2, column 5 against A in G3; any column short of its need for the
+    ''' whole qty loses the sale.
     ''' </summary>
     Function cek(ByVal prod, ByVal qty) As Integer
+        cek = qty
         For i = 0 To 5
             If i <> 5 Then
-                If g(1, i) <> 0 And g(1, i) >= (bom(prod, i) * qty) Then
-                    cek = qty
-                Else
+                If g(1, i) < (bom(prod, i) * qty) Then
                     cek = 0
                 End If
             Else
-                If g(2, 5) <= 0 Or g(2, 5) < (bom(prod, i) * qty) Then
+                If g(2, 5) < (bom(prod, i) * qty) Then
                     cek = 0
                 End If
             End If

@@ -39,4 +39,44 @@ Public Class RuleTests
             Assert.Equal("0", form.txtG2mF.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ADayDemandShortOfAnyMaterialIsLostWhole()
+        Using form = StartedGame()
+            PlayDay1(form)
+            PlayDay(form, "mE", "4", "mB 20", "mC 20", "5")
+            ' The first two days settle the empty entries 0 and 1 of the schedule.
+            Assert.Contains("Total Lost Sale Rp0", form.txtInfo.Text)
+            Dim cash = Double.Parse(form.txtUang.Text)
+
+            ' Day 3 settles 04 Mon, 2 P2 (6 mC, 2 mD, 2 A): G2 holds A but no mC and no mD.
+            PlayDay(form, "mB", "1", "mB 20", "mC 20", "0")
+            Assert.Contains("Jual p2 = 0 lost P2 = 2", form.txtInfo.Text)
+            Assert.Contains("Total Lost Sale Rp16000", form.txtInfo.Text)
+            Assert.Equal("0", form.txtG2mC.Text)
+            Assert.Equal("0", form.txtG2mD.Text)
+            Assert.Equal("5", form.txtG3A.Text)
+            Assert.Equal(cash - 16000 - 2000, Double.Parse(form.txtUang.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADayDemandCoveredByStockIsSoldWhole()
+        Using form = NewGame()
+            Opening(form, "20", "20", "0", "20", "30")
+            PlayDay(form, "mB", "0", "mB 20", "mE 21", "0")
+            PlayDay(form, "mB", "0", "mF 20", "mC 20", "0")
+            For played = 3 To 5
+                PlayDay(form, "mB", "0", "mD 18", "mC 20", "0")
+            Next
+            ' Day 5 settles 06 Wed, 2 P1: 4 mB, 2 mC, 8 mE and 2 mF, and no A, of which G3 holds none.
+            Assert.Contains("Jual p1 = 2 lost P1 = 0", form.txtInfo.Text)
+            Assert.Contains("Total penjualan Rp36000", form.txtInfo.Text)
+            Assert.Equal("10", form.txtG2mB.Text)
+            Assert.Equal("10", form.txtG2mC.Text)
+            Assert.Equal("0", form.txtG2mD.Text)
+            Assert.Equal("4", form.txtG2mE.Text)
+            Assert.Equal("12", form.txtG2mF.Text)
+        End Using
+    End Sub
 End Class
