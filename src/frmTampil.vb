@@ -648,6 +648,7 @@ Public Class frmTampil
         pendapatan()
 
         statusProduksiA = ""
+        statusG3 = ""
         ' One A takes 1 mE and 2 mF from G2. When the full order cannot be met, the largest amount
         ' the stock allows is built instead. Example: an order of 4 with 5 mE and 7 mF gives 3 A.
         If g(1, 3) >= kepQtyA And g(1, 4) >= (2 * kepQtyA) Then
@@ -780,25 +781,31 @@ Public Class frmTampil
 
         ' Purchases reach G1 only after processing, so bought material can be processed on a later
         ' day at the earliest.
+        statusG1 = ""
         If kepBeli = "mB" Then
             hargaBeli = hargaB
+            statusG1 = "Jumlah mB dari " & g(0, 0) & " menjadi " & (g(0, 0) + kepQtyBeli)
             g(0, 0) = g(0, 0) + kepQtyBeli
             txtG1mB.Text = g(0, 0)
         ElseIf kepBeli = "mC" Then
             hargaBeli = hargaC
+            statusG1 = "Jumlah mC dari " & g(0, 1) & " menjadi " & (g(0, 1) + kepQtyBeli)
             g(0, 1) = g(0, 1) + kepQtyBeli
             txtG1mC.Text = g(0, 1)
         ElseIf kepBeli = "mD" Then
 
             hargaBeli = hargaD
+            statusG1 = "Jumlah mD dari " & g(0, 2) & " menjadi " & (g(0, 2) + kepQtyBeli)
             g(0, 2) = g(0, 2) + kepQtyBeli
             txtG1mD.Text = g(0, 2)
         ElseIf kepBeli = "mE" Then
             hargaBeli = hargaE
+            statusG1 = "Jumlah mE dari " & g(0, 3) & " menjadi " & (g(0, 3) + kepQtyBeli)
             g(0, 3) = g(0, 3) + kepQtyBeli
             txtG1mE.Text = g(0, 3)
         ElseIf kepBeli = "mF" Then
             hargaBeli = hargaF
+            statusG1 = "Jumlah mF dari " & g(0, 4) & " menjadi " & (g(0, 4) + kepQtyBeli)
             g(0, 4) = g(0, 4) + kepQtyBeli
             txtG1mF.Text = g(0, 4)
         End If
@@ -807,15 +814,12 @@ Public Class frmTampil
         statusBeli = "Beli " & kepBeli & " sebanyak " & kepQtyBeli & " unit dengan biaya Rp" _
         & biayaBeli
 
-        statusG1 = ""
-        statusG1 = "Jumlah " & kepBeli & " dari " & g(0, 0) & " menjadi " & (g(0, 0) + kepQtyBeli)
 
-
-        totalBiaya = biayaBeli + biayaProduksi + biayaProsesM1 + biayaProsesM2 + biayaProduksi
+        totalBiaya = biayaBeli + biayaProduksi + biayaProsesM1 + biayaProsesM2
         uang = uang - totalBiaya
         txtUang.Text = Format(uang, "standard")
 
-        infoproduksiA = statusProduksiA & vbNewLine
+        infoproduksiA = statusProduksiA & " " & statusG3 & vbNewLine
         infoprosesM1 = statusProsesM1 & " " & statusG2M1 & vbNewLine
         infoprosesM2 = statusprosesM2 & " " & statusG2M2 & vbNewLine
         infoBeli = statusBeli & " " & statusG1 & vbNewLine

@@ -27,16 +27,32 @@ Public Class RuleTests
     <Fact>
     Public Sub AssemblyOfAIsLimitedByStock()
         Using form = StartedGame()
-            PlayDay(form, "mC", "10", "mF 20", "mE 21", "1")
+            PlayDay(form, "mC", "10", "mB 20", "mC 20", "0")
+            PlayDay(form, "mC", "0", "mF 20", "mE 21", "1")
             Assert.Contains("A gagal diproduksi", form.txtInfo.Text)
+            Assert.DoesNotContain("Jumlah A", form.txtInfo.Text)
             Assert.Equal("0", form.txtG3A.Text)
 
             ' G2 holds 12 mE and 14 mF: 14 mF make 7 A, not the 10 ordered.
             PlayDay(form, "mE", "4", "mB 20", "mC 20", "10")
-            Assert.Contains("A diproduksi sebanyak 7 dengan biaya Rp7000", form.txtInfo.Text)
+            Assert.Contains("A diproduksi sebanyak 7 dengan biaya Rp7000 Jumlah A dari 0 menjadi 7", form.txtInfo.Text)
             Assert.Equal("7", form.txtG3A.Text)
             Assert.Equal("5", form.txtG2mE.Text)
             Assert.Equal("0", form.txtG2mF.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADayCostsWhatItsLinesList()
+        Using form = StartedGame()
+            PlayDay1(form)
+            Assert.Contains("A diproduksi sebanyak 0 dengan biaya Rp0 Jumlah A dari 0 menjadi 0", form.txtInfo.Text)
+            Assert.Contains("Beli mC sebanyak 10 unit dengan biaya Rp10000 Jumlah mC dari 0 menjadi 10", form.txtInfo.Text)
+
+            PlayDay(form, "mE", "4", "mB 20", "mC 20", "5")
+            Assert.Contains("A diproduksi sebanyak 5 dengan biaya Rp5000 Jumlah A dari 0 menjadi 5", form.txtInfo.Text)
+            Assert.Contains("Beli mE sebanyak 4 unit dengan biaya Rp2000 Jumlah mE dari 8 menjadi 12", form.txtInfo.Text)
+            Assert.Equal("1,908,800.00", form.txtUang.Text)
         End Using
     End Sub
 
