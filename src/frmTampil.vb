@@ -1043,10 +1043,11 @@ Public Class frmTampil
         txtInfo.Text = ""
         txtInfo.Text = txtInfo.Text & "Nilai uang Kas = " & Format(uang, "standard") & vbNewLine
 
-        ' Closing valuation puts G1 at purchase price, G2 at the fixed per-unit rates on the next
-        ' line, and each A in G3 at obralG2A, 250. Example: 4 A in G3 are worth 1000.
+        ' Closing valuation puts G1 at purchase price, each G2 material at its own clearance price,
+        ' obralG2B for mB to obralG2F for mF, and each A in G3 at obralG2A, 250. Example: 4 A in G3
+        ' are worth 1000.
         nilaiG1 = (g(0, 0) * hargaB) + (g(0, 1) * hargaC) + (g(0, 2) * hargaD) + (g(0, 3) * hargaE) + (g(0, 4) * hargaF)
-        nilaiG2 = (g(1, 0) * hargaC) + (g(1, 1) * hargaE) + (g(1, 2) * 600) + (g(1, 4) * hargaE)
+        nilaiG2 = (g(1, 0) * obralG2B) + (g(1, 1) * obralG2C) + (g(1, 2) * obralG2D) + (g(1, 3) * obralG2E) + (g(1, 4) * obralG2F)
         nilaiG3 = g(2, 5) * obralG2A
 
         txtInfo.Text = txtInfo.Text & "Nilai persediaan di G1 = " & Format(nilaiG1, "standard") & vbNewLine

@@ -57,6 +57,22 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub FinishValuesEachG2MaterialAtItsClearancePrice()
+        Using form = NewGame()
+            Opening(form, "20", "20", "20", "20", "30")
+            PlayDay(form, "mB", "0", "mB 20", "mC 20", "0")
+            PlayDay(form, "mB", "0", "mD 18", "mE 21", "0")
+            PlayDay(form, "mB", "0", "mF 20", "mC 20", "0")
+            ' G2 holds 14 mB, 12 mC, 12 mD, 12 mE and 14 mF.
+            form.btnSelesai.PerformClick()
+            Assert.Contains("Nilai uang Kas = 1,831,200.00", form.txtInfo.Text)
+            Assert.Contains("Nilai persediaan di G1 = 46,400.00", form.txtInfo.Text)
+            Assert.Contains("Nilai persediaan di G2 = 41,600.00", form.txtInfo.Text)
+            Assert.Contains("Nilai Total Kekayaan adalah Rp1,919,200.00", form.txtInfo.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ADayDemandShortOfAnyMaterialIsLostWhole()
         Using form = StartedGame()
             PlayDay1(form)
