@@ -626,19 +626,25 @@ Public Class frmTampil
         biayaProsesM2 = 0
         biayaProduksi = 0
 
-        kepBeli = cboBeli.Text
-        kepQtyBeli = CInt(txtQtyBeli.Text)
+        ' A quantity or machine entry that is not a number ends the click here, before the day
+        ' is advanced, as an empty field does.
+        Try
+            kepBeli = cboBeli.Text
+            kepQtyBeli = CInt(txtQtyBeli.Text)
 
-        kepProsesM1 = Mid(cboM1.Text, 1, 2)
-        kepProsesM2 = Mid(cboM2.Text, 1, 2)
+            kepProsesM1 = Mid(cboM1.Text, 1, 2)
+            kepProsesM2 = Mid(cboM2.Text, 1, 2)
 
-        ' Quantity is the number at characters 4 and 5 of the item text times the utilisation,
-        ' rounded down. Example: "mD 18" at 0.7 gives 12.6, so 12 units. The utilisation text is
-        ' parsed with the current culture's decimal separator.
-        kepQtyM1 = Int(CDbl(Mid(cboM1.Text, 4, 2)) * CDbl(txtUtilitasM1.Text))
-        kepQtyM2 = Int(CDbl(Mid(cboM2.Text, 4, 2)) * CDbl(txtUtilitasM2.Text))
+            ' Quantity is the number at characters 4 and 5 of the item text times the utilisation,
+            ' rounded down. Example: "mD 18" at 0.7 gives 12.6, so 12 units. The utilisation text is
+            ' parsed with the current culture's decimal separator.
+            kepQtyM1 = Int(CDbl(Mid(cboM1.Text, 4, 2)) * CDbl(txtUtilitasM1.Text))
+            kepQtyM2 = Int(CDbl(Mid(cboM2.Text, 4, 2)) * CDbl(txtUtilitasM2.Text))
 
-        kepQtyA = CInt(txtQtyA.Text)
+            kepQtyA = CInt(txtQtyA.Text)
+        Catch ex As Exception
+            Exit Sub
+        End Try
 
         ' Sales run before assembly, processing and buying. Anything made or bought in this click
         ' can therefore serve demand only from the next click on. Assembly of A also draws on G2

@@ -74,6 +74,8 @@ Public Class JobTests
 
             PlayDay(form, "mE", "4", "mB 20", "mC 20", "")
             Assert.Equal("1", form.txtHari.Text)
+            PlayDay(form, "mE", "abc", "mB 20", "mC 20", "0")
+            Assert.Equal("1", form.txtHari.Text)
             Assert.Equal("10", form.txtG1mC.Text)
             Assert.Equal("1,915,800.00", form.txtUang.Text)
         End Using
