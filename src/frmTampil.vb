@@ -320,7 +320,7 @@ Public Class frmTampil
 
                 ' Opening stock is paid for at the same unit prices as hargaB to hargaF. Example:
                 ' 10 mB and 20 mE cost 10 * 2000 + 20 * 500 = 30000.
-                uang = uang - ((txtG1mB.Text * 2000) + (txtG1mC.Text * 1000) + (txtG1mD.Text * 800) + (txtG1mE.Text * 500) + (txtG1mF.Text * 1000))
+                uang = uang - ((txtG1mB.Text * hargaB) + (txtG1mC.Text * hargaC) + (txtG1mD.Text * hargaD) + (txtG1mE.Text * hargaE) + (txtG1mF.Text * hargaF))
                 txtUang.Text = Format(uang, "standard")
 
                 btnAwal.Enabled = False
